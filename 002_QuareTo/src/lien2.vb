@@ -1,0 +1,308 @@
+' Each calculation turns values typed into successive input boxes into one result shown in a
+' message box. Every calculation has its own event handler, nothing is kept between clicks, and
+' the handlers can run in any order. The area, profile thickness, speed, pull and wing loading
+' formulas are attached to the form's buttons through Handles clauses. The cable, glow plug,
+' propeller, engine size and tank suggestions are plain threshold ladders. Each InputBox string is
+' converted implicitly to the declared numeric type using the current culture, so an empty answer
+' from Cancel fails the conversion and throws.
+Public Class lien2
+
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+    ''' <summary>
+    ''' Engines of 3 cc or more get 17 m lines and anything smaller gets 14 m; for example, 2.5
+    ''' gives 14.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim cyl As Double
+        cyl = InputBox("Votre cylindrée en cc, exemple 3,5")
+
+        Dim longueurcable As Double
+        If cyl >= 3 Then
+            longueurcable = 17
+        Else : longueurcable = 14
+        End If
+        MsgBox("La longueur de câble conseillé est  " & longueurcable & " m")
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Only shows a notice in a message box; nothing here opens the address in a browser.
+    ''' </summary>
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lien.LinkClicked
+        MsgBox("Tous droits réservés http://site-perso.example")
+    End Sub
+
+    Private Sub Label1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+
+    End Sub
+
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Branches are tested top down, so the first upper bound the size fits picks the plug. Because
+    ''' bougie is Integer, the typed size is rounded on conversion: 3,5 becomes 4 (rounding half to
+    ''' even) and lands in the "&lt;= 6" branch.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim bougie As Integer
+        bougie = InputBox("Cylindrée en cc, exemple : 3,5")
+        Dim type As String
+        If bougie <= 2 Then
+            type = "R1 Extra Hot ou OS A3 ou Enya n°3"
+        ElseIf bougie <= 3.5 Then
+            type = "R2 Hot"
+        ElseIf bougie <= 6 Then
+            type = "R3 Medium ou OS n°8 ou Enya n°4"
+        ElseIf bougie <= 10 Then
+            type = "R4 Cold ou OS A5"
+        ElseIf bougie <= 13 Then
+            type = "R6 Cold Nitro ou OS R5"
+        ElseIf bougie <= 15 Then
+            type = "R7 Cold Nitro"
+        ElseIf bougie <= 30 Then
+            type = "R8 Cold Nitro ou Enya n°6"
+        Else
+            type = "Non répertorié"
+        End If
+        MsgBox("Votre bougie conseillée est  " & type)
+    End Sub
+
+    ''' <summary>
+    ''' A ladder of strict upper bounds where the first match wins; the typed size is first rounded
+    ''' to a whole number, so 5 gives 9*6 and 7 gives 8*13.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim helice As Integer
+        helice = InputBox("Cylindrée en cc, exemple : 3,5")
+        Dim type As String
+        If helice < 1.76 Then
+            type = "6*3"
+        ElseIf helice < 2.49 Then
+            type = "8*4"
+        ElseIf helice = 2.49 Then
+            type = "8*6"
+        ElseIf helice < 4 Then
+            type = "9*5"
+        ElseIf helice < 5.5 Then
+            type = "9*6"
+        ElseIf helice < 6.5 Then
+            type = "10*5 ou 10*6 (10*6 conseillé)"
+        ElseIf helice < 10 Then
+            type = "8*13"
+        Else
+            type = "Non répertorié"
+        End If
+        MsgBox("Votre hélice conseillée est  " & type)
+
+    End Sub
+
+    ''' <summary>
+    ''' Exact lookup from the maker's size, typed without the leading "0.", to cc; only the ten
+    ''' listed whole numbers match, so 40 gives 6.49 cc and 41 falls through to the not-listed
+    ''' message.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim cylindree As Integer
+        cylindree = InputBox("Taper votre cylindrée constructeur,exemple : 0.40 doit se noter 40")
+        Dim type As String
+        If cylindree = 10 Then
+            type = "1.76 cc"
+        ElseIf cylindree = 15 Then
+            type = "2.49 cc"
+        ElseIf cylindree = 25 Then
+            type = "4.07 cc"
+        ElseIf cylindree = 32 Then
+            type = "5.32 cc"
+        ElseIf cylindree = 35 Then
+            type = "5.77 cc"
+        ElseIf cylindree = 40 Then
+            type = "6.49 cc"
+        ElseIf cylindree = 46 Then
+            type = "7.64 cc"
+        ElseIf cylindree = 55 Then
+            type = "8.93 cc"
+        ElseIf cylindree = 61 Then
+            type = "9.95 cc"
+        ElseIf cylindree = 75 Then
+            type = "12.29 cc"
+        Else
+            type = "Non répertorié"
+        End If
+
+        MsgBox("Votre cylindrée est de  " & type)
+    End Sub
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim longueurcable As Double
+        longueurcable = InputBox("Longueur de vos câbles, en mètres")
+        Dim vitessem As Double
+        Dim vitesseh As Double
+        Dim tempsdevol As Double
+        tempsdevol = InputBox("Temps de vol, en minutes")
+        Dim Tours As Double
+        Tours = InputBox("Nombre de tours")
+        ' Speed in m/s is the lap length (6.28 × line length, about 2π × radius) times laps,
+        ' divided by flight seconds, and km/h is that times 3.6. For example, 15 m lines, 3
+        ' minutes and 20 laps give 1884 / 180 ≈ 10.47 m/s and 37.68 km/h. A time of 0 gives Double
+        ' infinity rather than an exception.
+        vitessem = ((6.28 * longueurcable * Tours) / (tempsdevol * 60))
+        vitesseh = (vitessem * 0.001 * 3600)
+        MsgBox("Votre vitesse de vol est de  " & vitessem & " m/s  et  " & vitesseh & " km/h")
+
+    End Sub
+
+
+
+    ''' <summary>
+    ''' Maps engine size to tank volume. The size is rounded to a whole number, so 2,5 becomes 2
+    ''' (half to even) and returns 30 cc; sizes over 10 get a message asking the user to round.
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim cylindree As Integer
+
+        cylindree = InputBox("Taper votre cylindrée, exemple : 2,5 ")
+        Dim type As String
+        If cylindree <= 2 Then
+            type = "30 cc"
+        ElseIf cylindree <= 2.5 Then
+            type = "40 cc"
+        ElseIf cylindree <= 4 Then
+            type = "55 cc"
+        ElseIf cylindree <= 6 Then
+            type = "80 ~ 90 cc"
+        ElseIf cylindree <= 8 Then
+            type = "100 ~ 110 cc"
+        ElseIf cylindree <= 10 Then
+            type = "130 cc"
+        Else
+            type = "Non répertorié, veuillez arrondir votre cylindrée"
+        End If
+
+        MsgBox("La taille de votre réservoir devrait être de  " & type)
+
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Dim longueurcable As Double
+        longueurcable = InputBox("Longueur de vos câbles, en mètres")
+        Dim Vitesse As Double
+        Vitesse = InputBox("Vitesse de l'avion, en m/s (peut être calculer précédemment")
+        Dim masse As Double
+        masse = InputBox("Masse de l'avion, en kg")
+        Dim traction As Double
+        ' Pull is m·v²/r with the line length as the radius: 1 kg at 20 m/s on 16 m lines gives
+        ' 25. A line length of 0 yields infinity.
+        traction = masse * Vitesse * Vitesse / longueurcable
+        MsgBox("Votre avion tire  " & traction & "  kg.s")
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim span As Double
+        Dim cordemax As Double
+        Dim cordemin As Double
+        Dim surface As Double
+        span = InputBox("Envergure de votre avion, en cm")
+        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
+        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        ' Treats the wing as a trapezoid, span × mean chord: a 100 cm span with 25 and 15 cm
+        ' chords gives 2000 cm².
+        surface = span * ((cordemax + cordemin) / 2)
+        MsgBox("Surface d'aile :  " & surface & "  cm²")
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Dim cordemax As Double
+        Dim cordemin As Double
+        Dim epaisseur As Double
+        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
+        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        ' Thickness is 19.5 % of the mean chord: 25 and 15 cm chords give 0.195 × 20 = 3.9 cm.
+        epaisseur = 0.195 * ((cordemax + cordemin) / 2)
+        MsgBox("L'épaisseur du profil doit être de  " & epaisseur & "  cm")
+    End Sub
+
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+
+    End Sub
+
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Shows Form2's default instance without hiding this form.
+        Form2.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on a click of either Label1 or Button3; it uses the same trapezoid formula as the wing,
+    ''' and only the prompt and message differ.
+    ''' </summary>
+    Private Sub Label1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click, Button3.Click
+        Dim span As Double
+        Dim cordemax As Double
+        Dim cordemin As Double
+        Dim surface As Double
+        span = InputBox("Envergure de votre stabilisateur, en cm")
+        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
+        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        surface = span * ((cordemax + cordemin) / 2)
+        MsgBox("Surface du stabilisateur :  " & surface & "  cm²")
+    End Sub
+
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim longueur As Double
+        Dim largeurmax As Double
+        Dim largeur As Double
+        Dim surface As Double
+        longueur = InputBox("Longueur du fuselage, en cm")
+        largeurmax = InputBox("Hauteur maximum (hauteur maximum), en cm")
+        largeur = InputBox("Largeur (largeur minimum) en cm")
+        ' Multiplies length by the sum of height and width, scales by 0.95 and 0.75, then doubles:
+        ' 60, 10 and 6 cm give 2 × 960 × 0.7125 = 1368 cm².
+        surface = 2 * (longueur * (largeurmax + largeur) * 0.95 * 0.75)
+        MsgBox("Surface du fuselage :  " & surface & "  cm²")
+    End Sub
+
+    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim span As Double
+        Dim cordemax As Double
+        Dim cordemin As Double
+        Dim surface As Double
+        span = InputBox("Envergure de votre avion, en cm")
+        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
+        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        ' Wing area in cm² divided by 100 gives dm², and each dm² counts as 60 g. A 100 cm span
+        ' with 25 and 15 cm chords gives 20 dm² and 1200 g.
+        surface = span * ((cordemax + cordemin) / 200) * 60
+        MsgBox("Charge alaire :  " & surface & "  g")
+    End Sub
+
+    ''' <summary>
+    ''' Form3 is shown before this form is hidden, so a window stays visible throughout. Hiding
+    ''' rather than closing keeps this instance loaded so it can be shown again.
+    ''' </summary>
+    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Form3.Show()
+        Me.Hide()
+    End Sub
+End Class
