@@ -2,7 +2,7 @@
 ' message box. Every calculation has its own event handler, nothing is kept between clicks, and
 ' the handlers can run in any order. The area, profile thickness, speed, pull and wing loading
 ' formulas are attached to the form's buttons through Handles clauses. The cable, glow plug,
-' propeller, engine size and tank suggestions are plain threshold ladders. Each InputBox string is
+' propeller, engine size and tank suggestions are in Form2. Each InputBox string is
 ' converted implicitly to the declared numeric type using the current culture, so an empty answer
 ' from Cancel fails the conversion and throws.
 Public Class lien2
@@ -10,21 +10,6 @@ Public Class lien2
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-    End Sub
-    ''' <summary>
-    ''' Engines of 3 cc or more get 17 m lines and anything smaller gets 14 m; for example, 2.5
-    ''' gives 14.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim cyl As Double
-        cyl = InputBox("Votre cylindrée en cc, exemple 3,5")
-
-        Dim longueurcable As Double
-        If cyl >= 3 Then
-            longueurcable = 17
-        Else : longueurcable = 14
-        End If
-        MsgBox("La longueur de câble conseillé est  " & longueurcable & " m")
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
@@ -54,99 +39,6 @@ Public Class lien2
 
     End Sub
 
-    ''' <summary>
-    ''' Branches are tested top down, so the first upper bound the size fits picks the plug. Because
-    ''' bougie is Integer, the typed size is rounded on conversion: 3,5 becomes 4 (rounding half to
-    ''' even) and lands in the "&lt;= 6" branch.
-    ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim bougie As Integer
-        bougie = InputBox("Cylindrée en cc, exemple : 3,5")
-        Dim type As String
-        If bougie <= 2 Then
-            type = "R1 Extra Hot ou OS A3 ou Enya n°3"
-        ElseIf bougie <= 3.5 Then
-            type = "R2 Hot"
-        ElseIf bougie <= 6 Then
-            type = "R3 Medium ou OS n°8 ou Enya n°4"
-        ElseIf bougie <= 10 Then
-            type = "R4 Cold ou OS A5"
-        ElseIf bougie <= 13 Then
-            type = "R6 Cold Nitro ou OS R5"
-        ElseIf bougie <= 15 Then
-            type = "R7 Cold Nitro"
-        ElseIf bougie <= 30 Then
-            type = "R8 Cold Nitro ou Enya n°6"
-        Else
-            type = "Non répertorié"
-        End If
-        MsgBox("Votre bougie conseillée est  " & type)
-    End Sub
-
-    ''' <summary>
-    ''' A ladder of strict upper bounds where the first match wins; the typed size is first rounded
-    ''' to a whole number, so 5 gives 9*6 and 7 gives 8*13.
-    ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim helice As Integer
-        helice = InputBox("Cylindrée en cc, exemple : 3,5")
-        Dim type As String
-        If helice < 1.76 Then
-            type = "6*3"
-        ElseIf helice < 2.49 Then
-            type = "8*4"
-        ElseIf helice = 2.49 Then
-            type = "8*6"
-        ElseIf helice < 4 Then
-            type = "9*5"
-        ElseIf helice < 5.5 Then
-            type = "9*6"
-        ElseIf helice < 6.5 Then
-            type = "10*5 ou 10*6 (10*6 conseillé)"
-        ElseIf helice < 10 Then
-            type = "8*13"
-        Else
-            type = "Non répertorié"
-        End If
-        MsgBox("Votre hélice conseillée est  " & type)
-
-    End Sub
-
-    ''' <summary>
-    ''' Exact lookup from the maker's size, typed without the leading "0.", to cc; only the ten
-    ''' listed whole numbers match, so 40 gives 6.49 cc and 41 falls through to the not-listed
-    ''' message.
-    ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim cylindree As Integer
-        cylindree = InputBox("Taper votre cylindrée constructeur,exemple : 0.40 doit se noter 40")
-        Dim type As String
-        If cylindree = 10 Then
-            type = "1.76 cc"
-        ElseIf cylindree = 15 Then
-            type = "2.49 cc"
-        ElseIf cylindree = 25 Then
-            type = "4.07 cc"
-        ElseIf cylindree = 32 Then
-            type = "5.32 cc"
-        ElseIf cylindree = 35 Then
-            type = "5.77 cc"
-        ElseIf cylindree = 40 Then
-            type = "6.49 cc"
-        ElseIf cylindree = 46 Then
-            type = "7.64 cc"
-        ElseIf cylindree = 55 Then
-            type = "8.93 cc"
-        ElseIf cylindree = 61 Then
-            type = "9.95 cc"
-        ElseIf cylindree = 75 Then
-            type = "12.29 cc"
-        Else
-            type = "Non répertorié"
-        End If
-
-        MsgBox("Votre cylindrée est de  " & type)
-    End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim longueurcable As Double
         longueurcable = InputBox("Longueur de vos câbles, en mètres")
@@ -167,35 +59,6 @@ Public Class lien2
     End Sub
 
 
-
-    ''' <summary>
-    ''' Maps engine size to tank volume. The size is rounded to a whole number, so 2,5 becomes 2
-    ''' (half to even) and returns 30 cc; sizes over 10 get a message asking the user to round.
-    ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim cylindree As Integer
-
-        cylindree = InputBox("Taper votre cylindrée, exemple : 2,5 ")
-        Dim type As String
-        If cylindree <= 2 Then
-            type = "30 cc"
-        ElseIf cylindree <= 2.5 Then
-            type = "40 cc"
-        ElseIf cylindree <= 4 Then
-            type = "55 cc"
-        ElseIf cylindree <= 6 Then
-            type = "80 ~ 90 cc"
-        ElseIf cylindree <= 8 Then
-            type = "100 ~ 110 cc"
-        ElseIf cylindree <= 10 Then
-            type = "130 cc"
-        Else
-            type = "Non répertorié, veuillez arrondir votre cylindrée"
-        End If
-
-        MsgBox("La taille de votre réservoir devrait être de  " & type)
-
-    End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim longueurcable As Double
