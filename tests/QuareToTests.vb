@@ -14,7 +14,7 @@ Public Class QuareToTests
         End Try
     End Function
 
-        <TestCase("Button1", "lien2", "Button5")>
+    <TestCase("Button1", "lien2", "Button5")>
     <TestCase("Button2", "Form2", "Button2")>
     <TestCase("Button3", "Form4", "Button1")>
     Public Sub SectionsOpenFromStartAndReturnToIt(open As String, name As String, back As String)
@@ -25,7 +25,7 @@ Public Class QuareToTests
         Assert.True(Shown(Form3) And Not Shown(section))
     End Sub
 
-        <TestCase("Button2", "Surface d'aile :  2000  cm²", "100", "25", "15")>
+    <TestCase("Button2", "Surface d'aile :  2000  cm²", "100", "25", "15")>
     <TestCase("Button1", "Surface du fuselage :  1368  cm²", "60", "10", "6")>
     <TestCase("Button3", "Surface du stabilisateur :  2000  cm²", "100", "25", "15")>
     <TestCase("Label1", "Surface du stabilisateur :  2000  cm²", "100", "25", "15")>
@@ -40,7 +40,7 @@ Public Class QuareToTests
 
     ' The thermal engine suggestions: the typed size is rounded when the ladder holds an Integer,
     ' the first bound that fits wins, and sizes past the ladder are not listed.
-        <TestCase("Button1", "3", "La longueur de câble conseillé est  17 m")>
+    <TestCase("Button1", "3", "La longueur de câble conseillé est  17 m")>
     <TestCase("Button1", "2,5", "La longueur de câble conseillé est  14 m")>
     <TestCase("Button3", "2", "Votre bougie conseillée est  R1 Extra Hot ou OS A3 ou Enya n°3")>
     <TestCase("Button3", "3,5", "Votre bougie conseillée est  R3 Medium ou OS n°8 ou Enya n°4")>
@@ -57,7 +57,7 @@ Public Class QuareToTests
     End Sub
 
     ' Cancel gives an empty answer, which no Double or Integer conversion takes.
-        <TestCase("Button1", "lien2", "Button5", "Button2")>
+    <TestCase("Button1", "lien2", "Button5", "Button2")>
     <TestCase("Button2", "Form2", "Button2", "Button3")>
     Public Sub CancelThrows(open As String, name As String, back As String, control As String)
         Assert.Throws(Of InvalidCastException)(Sub() InSection(open, name, back, Function(section) Click(section, control, New String() {Nothing})))
