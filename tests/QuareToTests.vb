@@ -56,10 +56,11 @@ Public Class QuareToTests
         Assert.AreEqual(expected, InSection("Button2", "Form2", "Button2", Function(form2) Click(form2, control, size)))
     End Sub
 
-    ' Cancel gives an empty answer, which no Double or Integer conversion takes.
-    <TestCase("Button1", "lien2", "Button5", "Button2")>
-    <TestCase("Button2", "Form2", "Button2", "Button3")>
-    Public Sub CancelThrows(open As String, name As String, back As String, control As String)
-        Assert.Throws(Of InvalidCastException)(Sub() InSection(open, name, back, Function(section) Click(section, control, New String() {Nothing})))
+    ' Cancel (Nothing) at any input box, or text that is no number, ends the job without a
+    ' message, whether the answer goes to a Double or to an Integer.
+    <TestCase("Button1", "lien2", "Button5", "Button6", "15", Nothing)>
+    <TestCase("Button2", "Form2", "Button2", "Button3", "abc")>
+    Public Sub CancelOrTextShowsNothing(open As String, name As String, back As String, control As String, ParamArray answers As String())
+        Assert.IsNull(InSection(open, name, back, Function(section) Click(section, control, answers)))
     End Sub
 End Class

@@ -7,8 +7,10 @@ Public Class ZalmelixTests
         Assert.AreEqual(expected, Click(Form1, "Button1", size))
     End Sub
 
-    <Test>
-    Public Sub CancelThrows()
-        Assert.Throws(Of InvalidCastException)(Sub() Click(Form1, "Button1", New String() {Nothing}))
+    ' Cancel (Nothing) or text that is no number ends the click without a message.
+    <TestCase(Nothing)>
+    <TestCase("abc")>
+    Public Sub CancelOrTextShowsNothing(answer As String)
+        Assert.IsNull(Click(Form1, "Button1", answer))
     End Sub
 End Class

@@ -7,9 +7,8 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cylindree As Double
         Dim taille As Double
-        ' InputBox returns a String; Cancel or non-numeric input fails the Double conversion and
-        ' throws.
-        cylindree = InputBox("Votre cylindrée")
+        ' InputBox returns a String; Cancel or non-numeric input ends the click without a message.
+        If Not Double.TryParse(InputBox("Votre cylindrée"), cylindree) Then Exit Sub
 
         ' Exactly 3 gets size 17.
         If cylindree >= 3 Then

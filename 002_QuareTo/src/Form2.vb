@@ -1,7 +1,7 @@
 ' The thermal engine window: each suggestion turns the typed engine size into an advice shown in
-' a message box. They are plain threshold ladders, and each InputBox string is converted
-' implicitly to the declared numeric type using the current culture, so an empty answer from
-' Cancel fails the conversion and throws.
+' a message box. They are plain threshold ladders, and each InputBox string is read as a number
+' in the current culture and stored in the declared numeric type; an empty answer from Cancel or
+' any other text ends the suggestion without a message.
 Public Class Form2
 
     ''' <summary>
@@ -10,7 +10,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cyl As Double
-        cyl = InputBox("Votre cylindrée en cc, exemple 3,5")
+        If Not Double.TryParse(InputBox("Votre cylindrée en cc, exemple 3,5"), cyl) Then Exit Sub
 
         Dim longueurcable As Double
         If cyl >= 3 Then
@@ -27,7 +27,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim bougie As Integer
-        bougie = InputBox("Cylindrée en cc, exemple : 3,5")
+        If Not Double.TryParse(InputBox("Cylindrée en cc, exemple : 3,5"), bougie) Then Exit Sub
         Dim type As String
         If bougie <= 2 Then
             type = "R1 Extra Hot ou OS A3 ou Enya n°3"
@@ -55,7 +55,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim helice As Integer
-        helice = InputBox("Cylindrée en cc, exemple : 3,5")
+        If Not Double.TryParse(InputBox("Cylindrée en cc, exemple : 3,5"), helice) Then Exit Sub
         Dim type As String
         If helice < 1.76 Then
             type = "6*3"
@@ -85,7 +85,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim cylindree As Integer
-        cylindree = InputBox("Taper votre cylindrée constructeur,exemple : 0.40 doit se noter 40")
+        If Not Double.TryParse(InputBox("Taper votre cylindrée constructeur,exemple : 0.40 doit se noter 40"), cylindree) Then Exit Sub
         Dim type As String
         If cylindree = 10 Then
             type = "1.76 cc"
@@ -121,7 +121,7 @@ Public Class Form2
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim cylindree As Integer
 
-        cylindree = InputBox("Taper votre cylindrée, exemple : 2,5 ")
+        If Not Double.TryParse(InputBox("Taper votre cylindrée, exemple : 2,5 "), cylindree) Then Exit Sub
         Dim type As String
         If cylindree <= 2 Then
             type = "30 cc"

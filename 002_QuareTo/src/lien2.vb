@@ -2,9 +2,9 @@
 ' message box. Every calculation has its own event handler, nothing is kept between clicks, and
 ' the handlers can run in any order. The area, profile thickness, speed, pull and wing loading
 ' formulas are attached to the form's buttons through Handles clauses. The cable, glow plug,
-' propeller, engine size and tank suggestions are in Form2. Each InputBox string is
-' converted implicitly to the declared numeric type using the current culture, so an empty answer
-' from Cancel fails the conversion and throws.
+' propeller, engine size and tank suggestions are in Form2. Each InputBox string is read as a
+' number in the current culture; an empty answer from Cancel or any other text ends the
+' calculation without a message.
 Public Class lien2
 
 
@@ -41,13 +41,13 @@ Public Class lien2
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim longueurcable As Double
-        longueurcable = InputBox("Longueur de vos câbles, en mètres")
+        If Not Double.TryParse(InputBox("Longueur de vos câbles, en mètres"), longueurcable) Then Exit Sub
         Dim vitessem As Double
         Dim vitesseh As Double
         Dim tempsdevol As Double
-        tempsdevol = InputBox("Temps de vol, en minutes")
+        If Not Double.TryParse(InputBox("Temps de vol, en minutes"), tempsdevol) Then Exit Sub
         Dim Tours As Double
-        Tours = InputBox("Nombre de tours")
+        If Not Double.TryParse(InputBox("Nombre de tours"), Tours) Then Exit Sub
         ' Speed in m/s is the lap length (6.28 × line length, about 2π × radius) times laps,
         ' divided by flight seconds, and km/h is that times 3.6. For example, 15 m lines, 3
         ' minutes and 20 laps give 1884 / 180 ≈ 10.47 m/s and 37.68 km/h. A time of 0 gives Double
@@ -62,11 +62,11 @@ Public Class lien2
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim longueurcable As Double
-        longueurcable = InputBox("Longueur de vos câbles, en mètres")
+        If Not Double.TryParse(InputBox("Longueur de vos câbles, en mètres"), longueurcable) Then Exit Sub
         Dim Vitesse As Double
-        Vitesse = InputBox("Vitesse de l'avion, en m/s (peut être calculer précédemment")
+        If Not Double.TryParse(InputBox("Vitesse de l'avion, en m/s (peut être calculer précédemment"), Vitesse) Then Exit Sub
         Dim masse As Double
-        masse = InputBox("Masse de l'avion, en kg")
+        If Not Double.TryParse(InputBox("Masse de l'avion, en kg"), masse) Then Exit Sub
         Dim traction As Double
         ' Pull is m·v²/r with the line length as the radius: 1 kg at 20 m/s on 16 m lines gives
         ' 25. A line length of 0 yields infinity.
@@ -79,9 +79,9 @@ Public Class lien2
         Dim cordemax As Double
         Dim cordemin As Double
         Dim surface As Double
-        span = InputBox("Envergure de votre avion, en cm")
-        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
-        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        If Not Double.TryParse(InputBox("Envergure de votre avion, en cm"), span) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde maximum (largeur maximum), en cm"), cordemax) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde minimum (largeur minimum) en cm"), cordemin) Then Exit Sub
         ' Treats the wing as a trapezoid, span × mean chord: a 100 cm span with 25 and 15 cm
         ' chords gives 2000 cm².
         surface = span * ((cordemax + cordemin) / 2)
@@ -92,8 +92,8 @@ Public Class lien2
         Dim cordemax As Double
         Dim cordemin As Double
         Dim epaisseur As Double
-        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
-        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        If Not Double.TryParse(InputBox("Corde maximum (largeur maximum), en cm"), cordemax) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde minimum (largeur minimum) en cm"), cordemin) Then Exit Sub
         ' Thickness is 19.5 % of the mean chord: 25 and 15 cm chords give 0.195 × 20 = 3.9 cm.
         epaisseur = 0.195 * ((cordemax + cordemin) / 2)
         MsgBox("L'épaisseur du profil doit être de  " & epaisseur & "  cm")
@@ -125,9 +125,9 @@ Public Class lien2
         Dim cordemax As Double
         Dim cordemin As Double
         Dim surface As Double
-        span = InputBox("Envergure de votre stabilisateur, en cm")
-        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
-        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        If Not Double.TryParse(InputBox("Envergure de votre stabilisateur, en cm"), span) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde maximum (largeur maximum), en cm"), cordemax) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde minimum (largeur minimum) en cm"), cordemin) Then Exit Sub
         surface = span * ((cordemax + cordemin) / 2)
         MsgBox("Surface du stabilisateur :  " & surface & "  cm²")
     End Sub
@@ -137,9 +137,9 @@ Public Class lien2
         Dim largeurmax As Double
         Dim largeur As Double
         Dim surface As Double
-        longueur = InputBox("Longueur du fuselage, en cm")
-        largeurmax = InputBox("Hauteur maximum (hauteur maximum), en cm")
-        largeur = InputBox("Largeur (largeur minimum) en cm")
+        If Not Double.TryParse(InputBox("Longueur du fuselage, en cm"), longueur) Then Exit Sub
+        If Not Double.TryParse(InputBox("Hauteur maximum (hauteur maximum), en cm"), largeurmax) Then Exit Sub
+        If Not Double.TryParse(InputBox("Largeur (largeur minimum) en cm"), largeur) Then Exit Sub
         ' Multiplies length by the sum of height and width, scales by 0.95 and 0.75, then doubles:
         ' 60, 10 and 6 cm give 2 × 960 × 0.7125 = 1368 cm².
         surface = 2 * (longueur * (largeurmax + largeur) * 0.95 * 0.75)
@@ -151,9 +151,9 @@ Public Class lien2
         Dim cordemax As Double
         Dim cordemin As Double
         Dim surface As Double
-        span = InputBox("Envergure de votre avion, en cm")
-        cordemax = InputBox("Corde maximum (largeur maximum), en cm")
-        cordemin = InputBox("Corde minimum (largeur minimum) en cm")
+        If Not Double.TryParse(InputBox("Envergure de votre avion, en cm"), span) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde maximum (largeur maximum), en cm"), cordemax) Then Exit Sub
+        If Not Double.TryParse(InputBox("Corde minimum (largeur minimum) en cm"), cordemin) Then Exit Sub
         ' Wing area in cm² divided by 100 gives dm², and each dm² counts as 60 g. A 100 cm span
         ' with 25 and 15 cm chords gives 20 dm² and 1200 g.
         surface = span * ((cordemax + cordemin) / 200) * 60
