@@ -134,15 +134,15 @@ Public Class lien2
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim longueur As Double
-        Dim largeurmax As Double
+        Dim hauteurmax As Double
         Dim largeur As Double
         Dim surface As Double
         If Not Double.TryParse(InputBox("Longueur du fuselage, en cm"), longueur) Then Exit Sub
-        If Not Double.TryParse(InputBox("Hauteur maximum (hauteur maximum), en cm"), largeurmax) Then Exit Sub
+        If Not Double.TryParse(InputBox("Hauteur maximum (hauteur maximum), en cm"), hauteurmax) Then Exit Sub
         If Not Double.TryParse(InputBox("Largeur (largeur minimum) en cm"), largeur) Then Exit Sub
         ' Multiplies length by the sum of height and width, scales by 0.95 and 0.75, then doubles:
         ' 60, 10 and 6 cm give 2 × 960 × 0.7125 = 1368 cm².
-        surface = 2 * (longueur * (largeurmax + largeur) * 0.95 * 0.75)
+        surface = 2 * (longueur * (hauteurmax + largeur) * 0.95 * 0.75)
         MsgBox("Surface du fuselage :  " & surface & "  cm²")
     End Sub
 
