@@ -150,14 +150,14 @@ Public Class lien2
         Dim span As Double
         Dim cordemax As Double
         Dim cordemin As Double
-        Dim surface As Double
+        Dim charge As Double
         If Not Double.TryParse(InputBox("Envergure de votre avion, en cm"), span) Then Exit Sub
         If Not Double.TryParse(InputBox("Corde maximum (largeur maximum), en cm"), cordemax) Then Exit Sub
         If Not Double.TryParse(InputBox("Corde minimum (largeur minimum) en cm"), cordemin) Then Exit Sub
         ' Wing area in cm² divided by 100 gives dm², and each dm² counts as 60 g. A 100 cm span
         ' with 25 and 15 cm chords gives 20 dm² and 1200 g.
-        surface = span * ((cordemax + cordemin) / 200) * 60
-        MsgBox("Charge alaire :  " & surface & "  g")
+        charge = span * ((cordemax + cordemin) / 200) * 60
+        MsgBox("Charge alaire :  " & charge & "  g")
     End Sub
 
     ''' <summary>
