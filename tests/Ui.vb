@@ -75,7 +75,7 @@ Friend Module Ui
                           Return True
                       End Function)
         Next
-        Dim message As Form = WaitFor(Function() FindForm(Function(f) f.Visible AndAlso TypeOf f Is Form AndAlso f.GetType().Name = "MessageBoxForm"), finished)
+        Dim message As Form = WaitFor(Function() FindForm(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm"), finished)
         Dim text As String = Nothing
         If message IsNot Nothing Then
             text = OnUi(message, Function()
